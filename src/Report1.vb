@@ -12,7 +12,7 @@ Public Class Report1
             ' Runs after InitializeComponent, which creates the adapter and the dataset. The whole
             ' table is loaded here; the ProductID filter is applied later by the report to these
             ' rows.
-            Me.TorteVel_WEB2DataSetTableAdapter1.Fill(Me.TORTEVEL_WEB2DataSet.TORTEVEL_WEB2DataSetTable)
+            Me.TORTEVEL_WEB2DataSetTableAdapter1.Fill(Me.TORTEVEL_WEB2DataSet.TORTEVEL_WEB2DataSetTable)
 
         Catch ex As Exception
             ' A failed fill only writes the message to debug output, so the report still builds
@@ -46,7 +46,7 @@ Public Class Report1
         Me.detail = New Telerik.Reporting.DetailSection()
         Me.nameDataTextBox = New Telerik.Reporting.TextBox()
         Me.TORTEVEL_WEB2DataSet = New Test.TORTEVEL_WEB2DataSet()
-        Me.TorteVel_WEB2DataSetTableAdapter1 = New Test.TORTEVEL_WEB2DataSetTableAdapters.TORTEVEL_WEB2DataSetTableAdapter()
+        Me.TORTEVEL_WEB2DataSetTableAdapter1 = New Test.TORTEVEL_WEB2DataSetTableAdapters.TORTEVEL_WEB2DataSetTableAdapter()
         CType(Me.TORTEVEL_WEB2DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
@@ -146,9 +146,9 @@ Public Class Report1
         Me.TORTEVEL_WEB2DataSet.DataSetName = "TORTEVEL_WEB2DataSet"
         Me.TORTEVEL_WEB2DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
-        'TorteVel_WEB2DataSetTableAdapter1
+        'TORTEVEL_WEB2DataSetTableAdapter1
         '
-        Me.TorteVel_WEB2DataSetTableAdapter1.ClearBeforeFill = True
+        Me.TORTEVEL_WEB2DataSetTableAdapter1.ClearBeforeFill = True
         '
         'Report1
         '
@@ -206,5 +206,5 @@ Public Class Report1
     Friend WithEvents detail As Telerik.Reporting.DetailSection
     Friend WithEvents nameDataTextBox As Telerik.Reporting.TextBox
     Friend WithEvents TORTEVEL_WEB2DataSet As Test.TORTEVEL_WEB2DataSet
-    Friend WithEvents TorteVel_WEB2DataSetTableAdapter1 As Test.TORTEVEL_WEB2DataSetTableAdapters.TORTEVEL_WEB2DataSetTableAdapter
+    Friend WithEvents TORTEVEL_WEB2DataSetTableAdapter1 As Test.TORTEVEL_WEB2DataSetTableAdapters.TORTEVEL_WEB2DataSetTableAdapter
 End Class
